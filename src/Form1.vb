@@ -148,7 +148,8 @@ Public Class Form1
 
                 ' Setting the TrackBar values here raises their ValueChanged handlers, which send
                 ' the new levels to the device as "L:" and "M:" commands.
-                If CheckBox5.Checked Then
+                ' A "nan" humidity (sensor failure) leaves both heaters where they are.
+                If CheckBox5.Checked And Not serialdata(4).ToString().Contains("nan") Then
                     ' Humidity below 60 matches no case and leaves both heaters where they are.
                     Select Case CInt(serialdata(4).ToString())
                         Case 60 To 70
@@ -169,9 +170,9 @@ Public Class Form1
 
                 End If
 
-                ' Field 4 is converted implicitly and compared to 98 as a number. The prompt
-                ' appears only while auto control is off.
-                If serialdata(4).ToString > 98 And CheckBox5.Checked = False And notappear <> 1 Then
+                ' Field 4 is converted implicitly and compared to 98 as a number, unless it reads
+                ' "nan". The prompt appears only while auto control is off.
+                If Not serialdata(4).ToString().Contains("nan") AndAlso serialdata(4).ToString > 98 And CheckBox5.Checked = False And notappear <> 1 Then
                     Form4.Show()
                     notappear = 1
                 End If

@@ -58,9 +58,17 @@ Friend Module Harness
         File.WriteAllText(Environment.GetEnvironmentVariable("BOX_READINGS"), Defaults & vbLf & String.Join(vbLf, changes) & vbLf)
     End Sub
 
+    ''' <summary>
+    ''' Gives the box time to take the lines sent, as the seconds between a user's action and the next
+    ''' poll do; a poll clears the line's buffers first.
+    ''' </summary>
+    Public Sub Settle()
+        Threading.Thread.Sleep(400)
+    End Sub
+
     ''' <summary>The lines the box has received, once it has caught up.</summary>
     Public Function BoxLog() As String()
-        Threading.Thread.Sleep(400)
+        Settle()
         Return File.ReadAllLines(Environment.GetEnvironmentVariable("BOX_LOG"))
     End Function
 
