@@ -66,6 +66,15 @@ Friend Module Harness
         Threading.Thread.Sleep(400)
     End Sub
 
+    ''' <summary>Lets the window manager's answers arrive.</summary>
+    Public Sub Pump(Optional until As Func(Of Boolean) = Nothing)
+        For i As Integer = 1 To If(until Is Nothing, 20, 100)
+            Application.DoEvents()
+            If until IsNot Nothing AndAlso until() Then Return
+            Threading.Thread.Sleep(50)
+        Next
+    End Sub
+
     ''' <summary>The lines the box has received, once it has caught up.</summary>
     Public Function BoxLog() As String()
         Settle()
@@ -121,6 +130,10 @@ Friend Module Harness
         ' Ticks come only from the tests.
         Forms.Form1.Timer1.Interval = Integer.MaxValue
         Forms.Form1.ToolStripButton3.PerformClick()
+        ' The box keeps its outputs between tests: each starts with all four off.
+        Forms.Form1.SerialPort1.WriteLine("D:0")
+        Settle()
         Poll()
+        File.WriteAllText(Environment.GetEnvironmentVariable("BOX_LOG"), "")
     End Sub
 End Module
