@@ -28,25 +28,32 @@ Public Class ViewTests
         ' Minimising is the window manager's work, as on a desktop.
         Dim windowManager = Process.Start("openbox")
         Threading.Thread.Sleep(500)
-        OnUi(Sub()
-                 Forms.Form1.Show()
-                 Dim f = Forms.Form1, p = Forms.PanelForm
-                 ' Under Mono, Visible stays False for a window shown again from the minimised state,
-                 ' though it is on the screen: the restored state tells.
-                 For Each view As Form In {f, p}
-                     If view Is p Then f.ToolStripButton4.PerformClick()
-                     Pump()
-                     view.WindowState = FormWindowState.Minimized
-                     Pump(Function() Not view.Visible AndAlso f.NotifyIcon1.Visible)
-                     Assert.True(f.NotifyIcon1.Visible)
-                     Raise(f.NotifyIcon1, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
-                     Pump(Function() view.WindowState = FormWindowState.Normal)
-                     Assert.Equal(FormWindowState.Normal, view.WindowState)
+        Try
+            OnUi(Sub()
+                     Forms.Form1.Show()
+                     Dim f = Forms.Form1, p = Forms.PanelForm
+                     Dim trayClick = Sub() Raise(f.NotifyIcon1, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+                     ' The icon shows from the start; a click on it puts it away.
+                     trayClick()
                      Assert.False(f.NotifyIcon1.Visible)
-                 Next
-                 Assert.Equal("panel", f.formName)
-             End Sub)
-        windowManager.Kill()
+                     ' Under Mono, Visible stays False for a window shown again from the minimised state,
+                     ' though it is on the screen: the restored state tells.
+                     For Each view As Form In {f, p}
+                         If view Is p Then f.ToolStripButton4.PerformClick()
+                         Pump()
+                         view.WindowState = FormWindowState.Minimized
+                         Pump(Function() f.NotifyIcon1.Visible)
+                         Assert.True(f.NotifyIcon1.Visible)
+                         trayClick()
+                         Pump(Function() view.WindowState = FormWindowState.Normal)
+                         Assert.Equal(FormWindowState.Normal, view.WindowState)
+                         Assert.False(f.NotifyIcon1.Visible)
+                     Next
+                     Assert.Equal("panel", f.formName)
+                 End Sub)
+        Finally
+            windowManager.Kill()
+        End Try
     End Sub
 
     <Fact>
