@@ -29,7 +29,7 @@ Friend Module Harness
                 Try
                     ClearSettings()
                     Readings()
-                    File.WriteAllText(Environment.GetEnvironmentVariable("BOX_LOG"), "")
+                    ClearBoxLog()
                     body()
                 Catch ex As Exception
                     failure = ex
@@ -75,22 +75,20 @@ Friend Module Harness
         Next
     End Sub
 
-    ''' <summary>The lines the box has received, once it has caught up.</summary>
-    Public Function BoxLog() As String()
-        Settle()
-        Return File.ReadAllLines(Environment.GetEnvironmentVariable("BOX_LOG"))
-    End Function
+    Public Sub ClearBoxLog()
+        File.WriteAllText(Environment.GetEnvironmentVariable("BOX_LOG"), "")
+    End Sub
 
-    ''' <summary>The box's log, less the polls' own requests.</summary>
+    ''' <summary>The lines the box has received, once it has caught up, less the polls' own requests.</summary>
     Public Function BoxCommands() As String()
-        Return BoxLog().Where(Function(l) l <> "A" AndAlso l <> "G" AndAlso l <> "B").ToArray()
+        Settle()
+        Return File.ReadAllLines(Environment.GetEnvironmentVariable("BOX_LOG")).Where(Function(l) l <> "A" AndAlso l <> "G" AndAlso l <> "B").ToArray()
     End Function
 
     ''' <summary>Calls a protected On... method, as the control does when the user acts on it.</summary>
     Public Sub Raise(target As Object, method As String, Optional args As EventArgs = Nothing)
         Dim m = target.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public,
                                           Nothing, {If(args, EventArgs.Empty).GetType()}, Nothing)
-        If m Is Nothing Then m = target.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
         m.Invoke(target, {If(args, EventArgs.Empty)})
     End Sub
 
@@ -134,6 +132,6 @@ Friend Module Harness
         Forms.Form1.SerialPort1.WriteLine("D:0")
         Settle()
         Poll()
-        File.WriteAllText(Environment.GetEnvironmentVariable("BOX_LOG"), "")
+        ClearBoxLog()
     End Sub
 End Module

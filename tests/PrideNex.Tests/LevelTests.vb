@@ -63,7 +63,7 @@ Public Class LevelTests
                  f.Button1.PerformClick()
                  f.ComboBox2.SelectedIndex = 3
                  Assert.Equal(0, f.TrackBar3.Value)
-                 File.WriteAllText(Environment.GetEnvironmentVariable("BOX_LOG"), "")
+                 ClearBoxLog()
                  f.ComboBox2.SelectedIndex = 2
                  Assert.Equal(77, f.TrackBar3.Value)
                  Assert.Equal({"N:77"}, BoxCommands())

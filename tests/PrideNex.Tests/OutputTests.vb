@@ -14,7 +14,7 @@ Public Class OutputTests
                  Assert.Equal({True, True, True, True}, {f.CheckBox1.Checked, f.CheckBox2.Checked, f.CheckBox3.Checked, f.CheckBox4.Checked})
                  Assert.Equal({True, True, True, True}, {p.SwitchButton1.Value, p.SwitchButton2.Value, p.SwitchButton3.Value, p.SwitchButton4.Value})
 
-                 File.WriteAllText(Environment.GetEnvironmentVariable("BOX_LOG"), "")
+                 ClearBoxLog()
                  For Each switch In {p.SwitchButton1, p.SwitchButton2, p.SwitchButton3, p.SwitchButton4}
                      Raise(switch, "OnClick")
                  Next
