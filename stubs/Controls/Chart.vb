@@ -137,7 +137,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public Property BorderColor As Color
         Public Property ChartArea As String = ""
         Public Property ChartType As SeriesChartType
-        Public Property Color As Color = Color.Empty
         Public Property Font As Font
         Public Property LabelBackColor As Color
         Public Property LabelBorderColor As Color
@@ -170,7 +169,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Inherits Control
         Implements Global.System.ComponentModel.ISupportInitialize
 
-        ' Line colours per palette, for series that set no colour of their own.
+        ' Line colours per palette.
         Private Shared ReadOnly PaletteColors As New Dictionary(Of ChartColorPalette, Color) From {
             {ChartColorPalette.None, Color.RoyalBlue}, {ChartColorPalette.Berry, Color.BlueViolet},
             {ChartColorPalette.EarthTones, Color.Peru}, {ChartColorPalette.SemiTransparent, Color.Tomato}}
@@ -270,8 +269,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
 
                 Dim legendY As Single = plot.Top + 2
                 For Each s As Series In Series
-                    Dim colour As Color = If(s.Color.IsEmpty, PaletteColors(Palette), s.Color)
-                    Using line As New Pen(colour, 2)
+                    Using line As New Pen(PaletteColors(Palette), 2)
                         Dim previous As PointF? = Nothing
                         For i As Integer = 0 To s.Points.Count - 1
                             Dim y As Double = s.Points(i).YValue
