@@ -32,5 +32,5 @@ exec 3<>"$BOX_PORT"
 stop() { exec 3>&-; kill "$socat_pid" 2>/dev/null || true; wait "$socat_pid" 2>/dev/null || true; rm -rf "$work"; }
 trap stop EXIT
 status=0
-LD_PRELOAD="$stubs/modemlines.so${LD_PRELOAD:+:$LD_PRELOAD}" MONO_IOMAP=all "$@" 3>&- || status=$?
+LD_PRELOAD="$stubs/modemlines.so${LD_PRELOAD:+:$LD_PRELOAD}" "$@" 3>&- || status=$?
 exit $status
