@@ -26,11 +26,11 @@ export BOX_PORT="/dev/ttyUSB$n"
 echo "Box stand-in on $BOX_PORT; readings in $BOX_READINGS, received lines in $BOX_LOG" >&2
 socat "PTY,link=$BOX_PORT,raw,echo=0" "EXEC:mono $box $BOX_READINGS $BOX_LOG" &
 socat_pid=$!
+stop() { exec 3>&-; kill "$socat_pid" 2>/dev/null || true; wait "$socat_pid" 2>/dev/null || true; rm -rf "$work"; }
+trap stop EXIT
 for _ in $(seq 50); do [ -e "$BOX_PORT" ] && break; sleep 0.1; done
 # Holding the line open keeps socat up while the program closes and opens the port again.
 exec 3<>"$BOX_PORT"
-stop() { exec 3>&-; kill "$socat_pid" 2>/dev/null || true; wait "$socat_pid" 2>/dev/null || true; rm -rf "$work"; }
-trap stop EXIT
 status=0
 LD_PRELOAD="$stubs/modemlines.so${LD_PRELOAD:+:$LD_PRELOAD}" "$@" 3>&- || status=$?
 exit $status
