@@ -613,6 +613,14 @@ Public Class Form1
             NotifyIcon1.Visible = False
         End If
 
+        ' Under Mono a view shown while it still reads Minimized is minimised again and hidden by its Resize,
+        ' and it reads Minimized until the window manager has answered: so it is shown once that answer is in.
+        Dim view As Form = If(formName = "panel", PanelForm, Me)
+        Do While view.WindowState = FormWindowState.Minimized
+            Application.DoEvents()
+        Loop
+        view.Visible = True
+
     End Sub
 
     Private Sub ToolStripButton3_Click(sender As Object, e As EventArgs) Handles ToolStripButton3.Click

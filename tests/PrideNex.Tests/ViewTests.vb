@@ -1,4 +1,4 @@
-''' <summary>The two views: switching, the tray, opacity, always-on-top, the panel's size and close.</summary>
+''' <summary>The two views: switching, chart range selection, the tray, opacity, always-on-top, the panel's size and close.</summary>
 Public Class ViewTests
 
     <Fact>
@@ -24,6 +24,18 @@ Public Class ViewTests
     End Sub
 
     <Fact>
+    Public Sub Charts_allow_range_selection_in_both_views()
+        OnUi(Sub()
+                 Forms.Form1.Show()
+                 Forms.Form1.ToolStripButton4.PerformClick()
+                 Dim f = Forms.Form1, p = Forms.PanelForm
+                 For Each chart In {f.Chart1, f.Chart2, f.Chart3, f.Chart4, p.ChartTemp, p.ChartRH, p.ChartCurrent, p.ChartVolt}
+                     Assert.True(chart.ChartAreas(0).CursorX.IsUserSelectionEnabled, chart.Name)
+                 Next
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Minimising_hides_to_the_tray_and_the_tray_restores_that_view()
         ' Minimising is the window manager's work, as on a desktop.
         Dim windowManager = Process.Start("openbox")
@@ -36,8 +48,6 @@ Public Class ViewTests
                      ' The icon shows from the start; a click on it puts it away.
                      trayClick()
                      Assert.False(f.NotifyIcon1.Visible)
-                     ' Under Mono, Visible stays False for a window shown again from the minimised state,
-                     ' though it is on the screen: the restored state tells.
                      For Each view As Form In {f, p}
                          If view Is p Then f.ToolStripButton4.PerformClick()
                          Pump()
@@ -47,6 +57,8 @@ Public Class ViewTests
                          trayClick()
                          Pump(Function() view.WindowState = FormWindowState.Normal)
                          Assert.Equal(FormWindowState.Normal, view.WindowState)
+                         Assert.True(view.Visible)
+                         Assert.True(If(view Is p, p.ToolStripButton2, f.ToolStripButton1).Visible)
                          Assert.False(f.NotifyIcon1.Visible)
                      Next
                      Assert.Equal("panel", f.formName)
