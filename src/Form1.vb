@@ -151,7 +151,7 @@ Public Class Form1
                 ' A "nan" humidity (sensor failure) leaves both heaters where they are.
                 If CheckBox5.Checked And Not serialdata(4).ToString().Contains("nan") Then
                     ' Humidity below 60 matches no case and leaves both heaters where they are.
-                    Select Case CInt(serialdata(4).ToString())
+                    Select Case CInt(Convert.ToDouble(serialdata(4).ToString(), myNfi))
                         Case 60 To 70
                             TrackBar1.Value = 100
                             TrackBar2.Value = 100
@@ -170,9 +170,9 @@ Public Class Form1
 
                 End If
 
-                ' Field 4 is converted implicitly and compared to 98 as a number, unless it reads
-                ' "nan". The prompt appears only while auto control is off.
-                If Not serialdata(4).ToString().Contains("nan") AndAlso serialdata(4).ToString > 98 And CheckBox5.Checked = False And notappear <> 1 Then
+                ' Field 4 is read as a number and compared to 98, unless it reads "nan". The prompt
+                ' appears only while auto control is off.
+                If Not serialdata(4).ToString().Contains("nan") AndAlso Convert.ToDouble(serialdata(4).ToString(), myNfi) > 98 And CheckBox5.Checked = False And notappear <> 1 Then
                     Form4.Show()
                     notappear = 1
                 End If
@@ -185,11 +185,15 @@ Public Class Form1
                 If Convert.ToDouble(VoltageBox.Text, myNfi) > 13 Or Convert.ToDouble(VoltageBox.Text, myNfi) < 11 Then
                     VoltageBox.BackColor = Color.Yellow
                     notification = "Voltage is out of limits."
+                Else
+                    VoltageBox.ResetBackColor()
                 End If
 
                 If Convert.ToDouble(CurrentBox.Text, myNfi) > 15 Then
                     CurrentBox.BackColor = Color.Yellow
                     notification = notification + " Current load is high."
+                Else
+                    CurrentBox.ResetBackColor()
                 End If
 
                 If serialdata(4).ToString().Contains("nan") Then
@@ -208,9 +212,9 @@ Public Class Form1
                 End If
 
 
-                ' Power is shown as its absolute value, rounded to whole watts. Maximum is the
-                ' max-current setting times 12 V, so 10 A gives 120 W.
-                ProgressBar1.Value = Convert.ToInt32(System.Math.Abs(Convert.ToDecimal(serialdata(3).ToString)))
+                ' Power is shown as its absolute value, rounded to whole watts, up to Maximum. Maximum
+                ' is the max-current setting times 12 V, so 10 A gives 120 W.
+                ProgressBar1.Value = System.Math.Min(ProgressBar1.Maximum, Convert.ToInt32(System.Math.Abs(Convert.ToDecimal(serialdata(3).ToString, myNfi))))
                 ToolTip1.SetToolTip(Me.ProgressBar1, PowerBox.Text & "/" & ProgressBar1.Maximum & " Watts ")
 
             End If
@@ -432,7 +436,7 @@ Public Class Form1
             ' Brightness is kept per preset and filter pair, under a key such as "Setup A_L bin1".
             ' A missing key returns "", which fails conversion and resets the slider to 0.
             TrackBar3.Value = GetSetting("Pegasus", "IntelliPowerBox", ComboBox1.SelectedItem + "_" + ComboBox2.SelectedItem, "")
-            SerialPort1.WriteLine("N:" & TrackBar3.Value)
+            If SerialPort1.IsOpen Then SerialPort1.WriteLine("N:" & TrackBar3.Value)
         Catch
             TrackBar3.Value = 0
         End Try
@@ -650,6 +654,8 @@ Public Class Form1
 
             End If
 
+        Catch ex As UnauthorizedAccessException
+            MsgBox("Serial port is used by another device", MsgBoxStyle.Critical)
         Catch
             MsgBox("Failed to connect to device", MsgBoxStyle.Critical, "Intelli Powerbox")
             SerialPort1.Close()
@@ -794,7 +800,7 @@ Public Class Form1
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
         Try
             TrackBar3.Value = GetSetting("Pegasus", "IntelliPowerBox", ComboBox1.SelectedItem + "_" + ComboBox2.SelectedItem, "")
-            SerialPort1.WriteLine("N:" & TrackBar3.Value)
+            If SerialPort1.IsOpen Then SerialPort1.WriteLine("N:" & TrackBar3.Value)
         Catch
             TrackBar3.Value = 0
         End Try

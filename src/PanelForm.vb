@@ -157,17 +157,16 @@ Public Class PanelForm
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         If ExpandLabel.Text = "Expand" Then
-            ' The label text is the only direction state, and both blocks below read it in the
-            ' same tick. Each tick moves the height 4 px, between 234 and 382. Renaming "Expand"
-            ' or "Shrink" in one place stops the animation.
+            ' The label text is the only direction state, read once per tick. Each tick moves the
+            ' height 4 px, between 234 and 382. Renaming "Expand" or "Shrink" in one place stops
+            ' the animation.
             If Me.Height < 382 Then
                 Me.Height = Me.Height + 4
             Else
                 Timer1.Enabled = False
                 ExpandLabel.Text = "Shrink"
             End If
-        End If
-        If ExpandLabel.Text = "Shrink" Then
+        ElseIf ExpandLabel.Text = "Shrink" Then
             If Me.Height > 234 Then
                 Me.Height = Me.Height - 4
             Else
@@ -207,6 +206,7 @@ Public Class PanelForm
             End If
 
         Catch
+            MsgBox("Failed to switch outputs", MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 
@@ -216,6 +216,7 @@ Public Class PanelForm
                 Form1.SerialPort1.WriteLine("D:" & "0")
             End If
         Catch
+            MsgBox("Failed to switch outputs", MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 

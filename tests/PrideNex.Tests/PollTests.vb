@@ -24,6 +24,28 @@ Public Class PollTests
                  Assert.Equal("Status Normal", f.Notifications.Text)
                  Assert.Equal("70%", f.battery_charge.Text)
                  Assert.Equal(15, f.ProgressBar1.Value)
+                 ' Power above the bar's 120 W (10 A x 12) fills it and still shows in its tooltip.
+                 Readings("watts=130")
+                 Poll()
+                 Assert.Equal(120, f.ProgressBar1.Value)
+                 Assert.Equal("130/120 Watts ", f.ToolTip1.GetToolTip(f.ProgressBar1))
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Readings_are_read_with_their_dot_in_a_comma_culture()
+        OnUi(Sub()
+                 Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+                 StartConnected()
+                 Dim f = Forms.Form1
+                 ' 85.3 % is below the prompt's 98 and in the 81-90 band; 14.9 W fills 15 W of the bar.
+                 Readings("humidity=85.3", "watts=14.9")
+                 Poll()
+                 Assert.False(Application.OpenForms.OfType(Of Global.PrideNex.Form4)().Any(Function(w) w.Visible))
+                 f.CheckBox5.Checked = True
+                 Poll()
+                 Assert.Equal(180, f.TrackBar1.Value)
+                 Assert.Equal(15, f.ProgressBar1.Value)
              End Sub)
     End Sub
 
