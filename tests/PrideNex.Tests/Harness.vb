@@ -92,6 +92,11 @@ Friend Module Harness
         m.Invoke(target, {If(args, EventArgs.Empty)})
     End Sub
 
+    ''' <summary>How many high-humidity prompts (Form4) are showing.</summary>
+    Public Function PromptsOpen() As Integer
+        Return Application.OpenForms.OfType(Of Global.PrideNex.Form4)().Count(Function(w) w.Visible)
+    End Function
+
     ''' <summary>One poll of the main window's Timer1.</summary>
     Public Sub Poll(Optional times As Integer = 1)
         For i As Integer = 1 To times

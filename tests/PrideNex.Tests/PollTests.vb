@@ -41,7 +41,7 @@ Public Class PollTests
                  ' 85.3 % is below the prompt's 98 and in the 81-90 band; 14.9 W fills 15 W of the bar.
                  Readings("humidity=85.3", "watts=14.9")
                  Poll()
-                 Assert.False(Application.OpenForms.OfType(Of Global.PrideNex.Form4)().Any(Function(w) w.Visible))
+                 Assert.Equal(0, PromptsOpen())
                  f.CheckBox5.Checked = True
                  Poll()
                  Assert.Equal(180, f.TrackBar1.Value)

@@ -1,10 +1,6 @@
 ''' <summary>The high-humidity prompt (Form4), the About window and a failed humidity sensor.</summary>
 Public Class PromptTests
 
-    Private Shared Function PromptsOpen() As Integer
-        Return Application.OpenForms.OfType(Of Global.PrideNex.Form4)().Count(Function(w) w.Visible)
-    End Function
-
     <Fact>
     Public Sub High_humidity_prompts_once_and_No_leaves_auto_control_off()
         OnUi(Sub()
