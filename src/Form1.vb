@@ -34,9 +34,9 @@ Public Class Form1
             Dim myNfi As System.Globalization.NumberFormatInfo
             ' Device numbers use a dot as the decimal separator. Parsing with en-US keeps "12.5"
             ' from being misread on machines whose culture uses a comma.
-            Dim login As New System.Globalization.CultureInfo("en-US", False)
+            Dim usCulture As New System.Globalization.CultureInfo("en-US", False)
 
-            myNfi = login.NumberFormat
+            myNfi = usCulture.NumberFormat
 
             ' Clearing both buffers first drops any leftover line, such as one from an earlier
             ' output command, so ReadLine gets the reply to this request.
@@ -707,9 +707,9 @@ Public Class Form1
     Private Sub batt_voltage_TextChanged(sender As Object, e As EventArgs) Handles batt_voltage.TextChanged
 
         Dim myNfi As System.Globalization.NumberFormatInfo
-        Dim login As New System.Globalization.CultureInfo("en-US", False)
+        Dim usCulture As New System.Globalization.CultureInfo("en-US", False)
 
-        myNfi = login.NumberFormat
+        myNfi = usCulture.NumberFormat
 
         Try
             ' These are resting-voltage steps for a lead-acid battery, so 12.45 V shows 70%.
@@ -793,7 +793,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles WarnIcon.Click
+    Private Sub WarnIcon_Click(sender As Object, e As EventArgs) Handles WarnIcon.Click
 
     End Sub
 
