@@ -9,6 +9,8 @@ Partial Class Form1
         Try
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
+                ' Under Mono the tray icon is not added to components, so it is disposed here.
+                NotifyIcon1.Dispose()
             End If
         Finally
             MyBase.Dispose(disposing)

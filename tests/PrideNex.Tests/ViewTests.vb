@@ -108,8 +108,11 @@ Public Class ViewTests
                  Forms.Form1.Show()
                  Forms.Form1.ToolStripButton4.PerformClick()
                  Dim f = Forms.Form1
+                 Dim trayDisposed = False
+                 AddHandler f.NotifyIcon1.Disposed, Sub() trayDisposed = True
                  Forms.PanelForm.Close()
                  Assert.True(f.IsDisposed)
+                 Assert.True(trayDisposed, "the tray icon outlives the program and its finalizer fails at exit")
              End Sub)
     End Sub
 End Class
